@@ -6,7 +6,7 @@ Dim i As Integer = 0
 Dim k As Char
     ' Empty text skips the loop and returns an empty string.
     While i <= (text.Length - 1)
-        k = CType(text.Substring(i, 1), Char)
+        k = text(i)
         Dim b As Integer = AscW(k)
         Dim c As Integer = b + 13
         If b <= 90 AndAlso b >= 65 Then
